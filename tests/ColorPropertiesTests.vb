@@ -5,6 +5,12 @@ Public Class ColorPropertiesTests
         Initial()
     End Sub
 
+    Private Shared Sub Type(r As String, g As String, b As String)
+        Window10VAR_R0.Text = r
+        Window10VAR_G0.Text = g
+        Window10VAR_B0.Text = b
+    End Sub
+
     ' Mono gives a one-line text box the height of its font, whatever height it is set to.
     Private Shared Sub AssertControl(c As Control, bounds As Rectangle, family As String, size As Single)
         Assert.Equal(bounds.Location, c.Location)
@@ -27,5 +33,36 @@ Public Class ColorPropertiesTests
         AssertControl(window.Controls("Button1"), New Rectangle(420, 4, 75, 27), "segoe ui", 9)
         AssertControl(window.Controls("Label1"), New Rectangle(4, 40, 491, 271), "consolas", 11)
         Assert.Equal("Save", window.Controls("Button1").Text)
+    End Sub
+
+    <Fact>
+    Sub TypingWhiteShowsItsPropertiesAndAnEmptyBoxClearsThem()
+        Type("255", "255", "255")
+        Dim lines = Window10Label10.Text.Split({vbCrLf}, StringSplitOptions.None)
+        Assert.Equal({"X = 95.0500", "Y = 100.0000", "Z = 108.9000", "x = 0.3127", "y = 0.3290", "n = 0.1347"}, lines.Take(6))
+        Assert.Equal("T = 6504.2 K", lines(6))
+        Assert.Equal(Color.FromArgb(0, 255, 0), Window10VAR_G0.BackColor)
+        Window10VAR_G0.Text = ""
+        Assert.Equal("", Window10Label10.Text)
+        Assert.Equal(Color.White, Window10VAR_G0.BackColor)
+    End Sub
+
+    ' 0 takes the straight part of the sRGB curve and 255 the power part.
+    <Fact>
+    Sub RedGivesItsChromaticityAndTemperatures()
+        Type("255", "0", "0")
+        Assert.Equal({"x = 0.6401", "y = 0.3300", "n = -2.1369", "T = 2654.7 K", "T = 2381.5 C", "T = 4318.7 F", "T = 4778.4 R"},
+                     Window10Label10.Text.Split({vbCrLf}, StringSplitOptions.None).Skip(3))
+        Assert.Equal(Color.FromArgb(0, 0, 0), Window10VAR_B0.BackColor)
+    End Sub
+
+    <Fact>
+    Sub TextThatIsNoWholeNumberFrom0To255HoldsNoValue()
+        For Each blue As String In {"256", "-1", "12.5", "abc"}
+            Type("10", "20", blue)
+            Assert.Equal("", Window10Label10.Text)
+            Assert.Equal(Color.White, Window10VAR_B0.BackColor)
+            Assert.Equal(Color.FromArgb(10, 0, 0), Window10VAR_R0.BackColor)
+        Next
     End Sub
 End Class
