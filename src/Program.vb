@@ -22,7 +22,7 @@ Partial Module CodeAlg
     Friend Window10Memory110 As New MemoryControl
     Friend Window10Memory120 As New MemoryControl
     Friend Window10Memory130 As New MemoryControl
-    Friend Window10Button10 As New ButtonControl
+    Friend WithEvents Window10Button10 As New ButtonControl
     Friend Window10Save_dialog10 As New SaveDialogControl
     Friend _Useful_objects0_Useful_objects0 As New UsefulForm
     Friend _Useful_objects0_Screen0 As New UsefulObject
@@ -90,4 +90,15 @@ Partial Module CodeAlg
         Dim c = v / 255
         Return If(c <= 0.04045, c / 12.92, ((c + 0.055) / 1.055) ^ 2.4)
     End Function
+
+    Private Sub Window10Button10_Click(sender As Object, e As EventArgs) Handles Window10Button10.Click
+        Dim path = Window10Save_dialog10.ShowDialog()
+        If path <> "" Then SaveProperties(path)
+    End Sub
+
+    ' Writes the three inputs, then Label1's lines as they stand, to an ASCII text file.
+    Sub SaveProperties(path As String)
+        File.WriteAllText(path, "R = " & Window10VAR_R0.Text & vbCrLf & "G = " & Window10VAR_G0.Text & vbCrLf &
+            "B = " & Window10VAR_B0.Text & vbCrLf & Window10Label10.Text & vbCrLf, System.Text.Encoding.ASCII)
+    End Sub
 End Module

@@ -65,4 +65,16 @@ Public Class ColorPropertiesTests
             Assert.Equal(Color.FromArgb(10, 0, 0), Window10VAR_R0.BackColor)
         Next
     End Sub
+
+    <Fact>
+    Sub SavingWritesTheInputsThenTheProperties()
+        Type("255", "255", "255")
+        Dim path = IO.Path.GetTempFileName()
+        SaveProperties(path)
+        Dim lines = File.ReadAllLines(path, System.Text.Encoding.ASCII)
+        File.Delete(path)
+        Assert.Equal({"R = 255", "G = 255", "B = 255"}, lines.Take(3))
+        Assert.Equal(Window10Label10.Text.Split({vbCrLf}, StringSplitOptions.None), lines.Skip(3))
+        Assert.Equal(13, lines.Length)
+    End Sub
 End Class
