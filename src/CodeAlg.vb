@@ -8,7 +8,7 @@ Partial Module CodeAlg
         Window10Window10.MyObj.proj = proj
         Window10Window10.MyObj.obj = Window10Window10
         Window10Window10.MyObj.VBname = "Window10Window10"
-        Window10Window10.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Window10.MyObj.MyForm = Window10Window10.MyObj
         ReDims(RunProj.f, 0, 0)
         RunProj.f(RunProj.f.Length - 1) = Window10Window10.MyObj
         ReDimsO(Window10Window10.MyObj.MyForm.MyObjs, 0, 0)
@@ -17,140 +17,140 @@ Partial Module CodeAlg
         Window10VAR_R0.MyObj.proj = proj
         Window10VAR_R0.MyObj.obj = Window10VAR_R0
         Window10VAR_R0.MyObj.VBname = "Window10VAR_R0"
-        Window10VAR_R0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_R0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_R0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_R0.MyObj.MyForm.MyObjs(Window10VAR_R0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_R0.MyObj
         Window10VAR_G0.MyObj = New TextBoks(True, True, False)
         Window10VAR_G0.MyObj.proj = proj
         Window10VAR_G0.MyObj.obj = Window10VAR_G0
         Window10VAR_G0.MyObj.VBname = "Window10VAR_G0"
-        Window10VAR_G0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_G0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_G0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_G0.MyObj.MyForm.MyObjs(Window10VAR_G0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_G0.MyObj
         Window10VAR_B0.MyObj = New TextBoks(True, True, False)
         Window10VAR_B0.MyObj.proj = proj
         Window10VAR_B0.MyObj.obj = Window10VAR_B0
         Window10VAR_B0.MyObj.VBname = "Window10VAR_B0"
-        Window10VAR_B0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_B0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_B0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_B0.MyObj.MyForm.MyObjs(Window10VAR_B0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_B0.MyObj
         Window10Label10.MyObj = New Label(True, True, False)
         Window10Label10.MyObj.proj = proj
         Window10Label10.MyObj.obj = Window10Label10
         Window10Label10.MyObj.VBname = "Window10Label10"
-        Window10Label10.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Label10.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10Label10.MyObj.MyForm.MyObjs, 0, 0)
         Window10Label10.MyObj.MyForm.MyObjs(Window10Label10.MyObj.MyForm.MyObjs.Length - 1) = Window10Label10.MyObj
         Window10TEMP0.MyObj = New Memory(True, True, False)
         Window10TEMP0.MyObj.proj = proj
         Window10TEMP0.MyObj.obj = Window10TEMP0
         Window10TEMP0.MyObj.VBname = "Window10TEMP0"
-        Window10TEMP0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10TEMP0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10TEMP0.MyObj.MyForm.MyObjs, 0, 0)
         Window10TEMP0.MyObj.MyForm.MyObjs(Window10TEMP0.MyObj.MyForm.MyObjs.Length - 1) = Window10TEMP0.MyObj
         Window10VAR_X0.MyObj = New Memory(True, True, False)
         Window10VAR_X0.MyObj.proj = proj
         Window10VAR_X0.MyObj.obj = Window10VAR_X0
         Window10VAR_X0.MyObj.VBname = "Window10VAR_X0"
-        Window10VAR_X0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_X0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_X0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_X0.MyObj.MyForm.MyObjs(Window10VAR_X0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_X0.MyObj
         Window10VAR_Y0.MyObj = New Memory(True, True, False)
         Window10VAR_Y0.MyObj.proj = proj
         Window10VAR_Y0.MyObj.obj = Window10VAR_Y0
         Window10VAR_Y0.MyObj.VBname = "Window10VAR_Y0"
-        Window10VAR_Y0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_Y0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_Y0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_Y0.MyObj.MyForm.MyObjs(Window10VAR_Y0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_Y0.MyObj
         Window10VAR_Z0.MyObj = New Memory(True, True, False)
         Window10VAR_Z0.MyObj.proj = proj
         Window10VAR_Z0.MyObj.obj = Window10VAR_Z0
         Window10VAR_Z0.MyObj.VBname = "Window10VAR_Z0"
-        Window10VAR_Z0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_Z0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_Z0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_Z0.MyObj.MyForm.MyObjs(Window10VAR_Z0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_Z0.MyObj
         Window10VAR_LX0.MyObj = New Memory(True, True, False)
         Window10VAR_LX0.MyObj.proj = proj
         Window10VAR_LX0.MyObj.obj = Window10VAR_LX0
         Window10VAR_LX0.MyObj.VBname = "Window10VAR_LX0"
-        Window10VAR_LX0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_LX0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_LX0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_LX0.MyObj.MyForm.MyObjs(Window10VAR_LX0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_LX0.MyObj
         Window10VAR_LY0.MyObj = New Memory(True, True, False)
         Window10VAR_LY0.MyObj.proj = proj
         Window10VAR_LY0.MyObj.obj = Window10VAR_LY0
         Window10VAR_LY0.MyObj.VBname = "Window10VAR_LY0"
-        Window10VAR_LY0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_LY0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_LY0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_LY0.MyObj.MyForm.MyObjs(Window10VAR_LY0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_LY0.MyObj
         Window10VAR_N0.MyObj = New Memory(True, True, False)
         Window10VAR_N0.MyObj.proj = proj
         Window10VAR_N0.MyObj.obj = Window10VAR_N0
         Window10VAR_N0.MyObj.VBname = "Window10VAR_N0"
-        Window10VAR_N0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10VAR_N0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10VAR_N0.MyObj.MyForm.MyObjs, 0, 0)
         Window10VAR_N0.MyObj.MyForm.MyObjs(Window10VAR_N0.MyObj.MyForm.MyObjs.Length - 1) = Window10VAR_N0.MyObj
         Window10TEMP_C0.MyObj = New Memory(True, True, False)
         Window10TEMP_C0.MyObj.proj = proj
         Window10TEMP_C0.MyObj.obj = Window10TEMP_C0
         Window10TEMP_C0.MyObj.VBname = "Window10TEMP_C0"
-        Window10TEMP_C0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10TEMP_C0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10TEMP_C0.MyObj.MyForm.MyObjs, 0, 0)
         Window10TEMP_C0.MyObj.MyForm.MyObjs(Window10TEMP_C0.MyObj.MyForm.MyObjs.Length - 1) = Window10TEMP_C0.MyObj
         Window10TEMP_F0.MyObj = New Memory(True, True, False)
         Window10TEMP_F0.MyObj.proj = proj
         Window10TEMP_F0.MyObj.obj = Window10TEMP_F0
         Window10TEMP_F0.MyObj.VBname = "Window10TEMP_F0"
-        Window10TEMP_F0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10TEMP_F0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10TEMP_F0.MyObj.MyForm.MyObjs, 0, 0)
         Window10TEMP_F0.MyObj.MyForm.MyObjs(Window10TEMP_F0.MyObj.MyForm.MyObjs.Length - 1) = Window10TEMP_F0.MyObj
         Window10TEMP_R0.MyObj = New Memory(True, True, False)
         Window10TEMP_R0.MyObj.proj = proj
         Window10TEMP_R0.MyObj.obj = Window10TEMP_R0
         Window10TEMP_R0.MyObj.VBname = "Window10TEMP_R0"
-        Window10TEMP_R0.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10TEMP_R0.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10TEMP_R0.MyObj.MyForm.MyObjs, 0, 0)
         Window10TEMP_R0.MyObj.MyForm.MyObjs(Window10TEMP_R0.MyObj.MyForm.MyObjs.Length - 1) = Window10TEMP_R0.MyObj
         Window10Memory110.MyObj = New Memory(True, True, False)
         Window10Memory110.MyObj.proj = proj
         Window10Memory110.MyObj.obj = Window10Memory110
         Window10Memory110.MyObj.VBname = "Window10Memory110"
-        Window10Memory110.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Memory110.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10Memory110.MyObj.MyForm.MyObjs, 0, 0)
         Window10Memory110.MyObj.MyForm.MyObjs(Window10Memory110.MyObj.MyForm.MyObjs.Length - 1) = Window10Memory110.MyObj
         Window10Memory120.MyObj = New Memory(True, True, False)
         Window10Memory120.MyObj.proj = proj
         Window10Memory120.MyObj.obj = Window10Memory120
         Window10Memory120.MyObj.VBname = "Window10Memory120"
-        Window10Memory120.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Memory120.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10Memory120.MyObj.MyForm.MyObjs, 0, 0)
         Window10Memory120.MyObj.MyForm.MyObjs(Window10Memory120.MyObj.MyForm.MyObjs.Length - 1) = Window10Memory120.MyObj
         Window10Memory130.MyObj = New Memory(True, True, False)
         Window10Memory130.MyObj.proj = proj
         Window10Memory130.MyObj.obj = Window10Memory130
         Window10Memory130.MyObj.VBname = "Window10Memory130"
-        Window10Memory130.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Memory130.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10Memory130.MyObj.MyForm.MyObjs, 0, 0)
         Window10Memory130.MyObj.MyForm.MyObjs(Window10Memory130.MyObj.MyForm.MyObjs.Length - 1) = Window10Memory130.MyObj
         Window10Button10.MyObj = New Button(True, True, False)
         Window10Button10.MyObj.proj = proj
         Window10Button10.MyObj.obj = Window10Button10
         Window10Button10.MyObj.VBname = "Window10Button10"
-        Window10Button10.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Button10.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10Button10.MyObj.MyForm.MyObjs, 0, 0)
         Window10Button10.MyObj.MyForm.MyObjs(Window10Button10.MyObj.MyForm.MyObjs.Length - 1) = Window10Button10.MyObj
         Window10Save_dialog10.MyObj = New SaveDialog(True, True, False)
         Window10Save_dialog10.MyObj.proj = proj
         Window10Save_dialog10.MyObj.obj = Window10Save_dialog10
         Window10Save_dialog10.MyObj.VBname = "Window10Save_dialog10"
-        Window10Save_dialog10.MyObj.MyObj.MyForm = Window10Window10.MyObj
+        Window10Save_dialog10.MyObj.MyForm = Window10Window10.MyObj
         ReDimsO(Window10Save_dialog10.MyObj.MyForm.MyObjs, 0, 0)
         Window10Save_dialog10.MyObj.MyForm.MyObjs(Window10Save_dialog10.MyObj.MyForm.MyObjs.Length - 1) = Window10Save_dialog10.MyObj
         _Useful_objects0_Useful_objects0.MyObj = New Forms(True, False, True, False)
         _Useful_objects0_Useful_objects0.MyObj.proj = proj
         _Useful_objects0_Useful_objects0.MyObj.obj = _Useful_objects0_Useful_objects0
         _Useful_objects0_Useful_objects0.MyObj.VBname = "_Useful_objects0_Useful_objects0"
-        _Useful_objects0_Useful_objects0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Useful_objects0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDims(RunProj.f, 0, 0)
         RunProj.f(RunProj.f.Length - 1) = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Useful_objects0.MyObj.MyForm.MyObjs, 0, 0)
@@ -159,70 +159,70 @@ Partial Module CodeAlg
         _Useful_objects0_Screen0.MyObj.proj = proj
         _Useful_objects0_Screen0.MyObj.obj = _Useful_objects0_Screen0
         _Useful_objects0_Screen0.MyObj.VBname = "_Useful_objects0_Screen0"
-        _Useful_objects0_Screen0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Screen0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Screen0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Screen0.MyObj.MyForm.MyObjs(_Useful_objects0_Screen0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Screen0.MyObj
         _Useful_objects0_Files_and_paths0.MyObj = New Poleznie("_Files and paths")
         _Useful_objects0_Files_and_paths0.MyObj.proj = proj
         _Useful_objects0_Files_and_paths0.MyObj.obj = _Useful_objects0_Files_and_paths0
         _Useful_objects0_Files_and_paths0.MyObj.VBname = "_Useful_objects0_Files_and_paths0"
-        _Useful_objects0_Files_and_paths0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Files_and_paths0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Files_and_paths0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Files_and_paths0.MyObj.MyForm.MyObjs(_Useful_objects0_Files_and_paths0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Files_and_paths0.MyObj
         _Useful_objects0_Interrupts0.MyObj = New Poleznie("_Interrupts")
         _Useful_objects0_Interrupts0.MyObj.proj = proj
         _Useful_objects0_Interrupts0.MyObj.obj = _Useful_objects0_Interrupts0
         _Useful_objects0_Interrupts0.MyObj.VBname = "_Useful_objects0_Interrupts0"
-        _Useful_objects0_Interrupts0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Interrupts0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Interrupts0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Interrupts0.MyObj.MyForm.MyObjs(_Useful_objects0_Interrupts0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Interrupts0.MyObj
         _Useful_objects0_System0.MyObj = New Poleznie("_System")
         _Useful_objects0_System0.MyObj.proj = proj
         _Useful_objects0_System0.MyObj.obj = _Useful_objects0_System0
         _Useful_objects0_System0.MyObj.VBname = "_Useful_objects0_System0"
-        _Useful_objects0_System0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_System0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_System0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_System0.MyObj.MyForm.MyObjs(_Useful_objects0_System0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_System0.MyObj
         _Useful_objects0_Registry0.MyObj = New Poleznie("_Registry")
         _Useful_objects0_Registry0.MyObj.proj = proj
         _Useful_objects0_Registry0.MyObj.obj = _Useful_objects0_Registry0
         _Useful_objects0_Registry0.MyObj.VBname = "_Useful_objects0_Registry0"
-        _Useful_objects0_Registry0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Registry0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Registry0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Registry0.MyObj.MyForm.MyObjs(_Useful_objects0_Registry0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Registry0.MyObj
         _Useful_objects0_Call_event0.MyObj = New Poleznie("_Call event")
         _Useful_objects0_Call_event0.MyObj.proj = proj
         _Useful_objects0_Call_event0.MyObj.obj = _Useful_objects0_Call_event0
         _Useful_objects0_Call_event0.MyObj.VBname = "_Useful_objects0_Call_event0"
-        _Useful_objects0_Call_event0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Call_event0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Call_event0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Call_event0.MyObj.MyForm.MyObjs(_Useful_objects0_Call_event0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Call_event0.MyObj
         _Useful_objects0_Text0.MyObj = New Poleznie("_Text")
         _Useful_objects0_Text0.MyObj.proj = proj
         _Useful_objects0_Text0.MyObj.obj = _Useful_objects0_Text0
         _Useful_objects0_Text0.MyObj.VBname = "_Useful_objects0_Text0"
-        _Useful_objects0_Text0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Text0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Text0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Text0.MyObj.MyForm.MyObjs(_Useful_objects0_Text0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Text0.MyObj
         _Useful_objects0_Show_messange0.MyObj = New Poleznie("_Show messange")
         _Useful_objects0_Show_messange0.MyObj.proj = proj
         _Useful_objects0_Show_messange0.MyObj.obj = _Useful_objects0_Show_messange0
         _Useful_objects0_Show_messange0.MyObj.VBname = "_Useful_objects0_Show_messange0"
-        _Useful_objects0_Show_messange0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Show_messange0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Show_messange0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Show_messange0.MyObj.MyForm.MyObjs(_Useful_objects0_Show_messange0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Show_messange0.MyObj
         _Useful_objects0_Date0.MyObj = New Poleznie("_Date")
         _Useful_objects0_Date0.MyObj.proj = proj
         _Useful_objects0_Date0.MyObj.obj = _Useful_objects0_Date0
         _Useful_objects0_Date0.MyObj.VBname = "_Useful_objects0_Date0"
-        _Useful_objects0_Date0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Date0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Date0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Date0.MyObj.MyForm.MyObjs(_Useful_objects0_Date0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Date0.MyObj
         _Useful_objects0_Advanced_tools0.MyObj = New Poleznie("_Advanced tools")
         _Useful_objects0_Advanced_tools0.MyObj.proj = proj
         _Useful_objects0_Advanced_tools0.MyObj.obj = _Useful_objects0_Advanced_tools0
         _Useful_objects0_Advanced_tools0.MyObj.VBname = "_Useful_objects0_Advanced_tools0"
-        _Useful_objects0_Advanced_tools0.MyObj.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
+        _Useful_objects0_Advanced_tools0.MyObj.MyForm = _Useful_objects0_Useful_objects0.MyObj
         ReDimsO(_Useful_objects0_Advanced_tools0.MyObj.MyForm.MyObjs, 0, 0)
         _Useful_objects0_Advanced_tools0.MyObj.MyForm.MyObjs(_Useful_objects0_Advanced_tools0.MyObj.MyForm.MyObjs.Length - 1) = _Useful_objects0_Advanced_tools0.MyObj
         Window10Window10.Controls.Add(Window10VAR_R0)

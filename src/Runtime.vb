@@ -23,13 +23,6 @@ Public Class ProjectObject
     Public obj As Object
     Public VBname As String
     Public MyForm As Forms
-
-    ' Initial() sets the form through MyObj.MyForm and reads it through MyForm: both are this object's.
-    Public ReadOnly Property MyObj As ProjectObject
-        Get
-            Return Me
-        End Get
-    End Property
 End Class
 
 Public Class Forms
