@@ -83,7 +83,7 @@ Public Class Props
     Public BackColor, BackgroundImage, BackgroundImageLayout, BorderStyle, CheckFileExists, CheckPathExists, ControlBox As String
     Private contextMenu, mainMenu As String
 
-    Default Public Property ContextMenuStrip(flag As Boolean) As String
+    Public Property ContextMenuStrip(flag As Boolean) As String
         Get
             Return contextMenu
         End Get
