@@ -18,7 +18,6 @@ namespace Ibm.Terminal.Tester.Ft.Value
 			// from the table when read back.
 			persistOut.Write(COLOR,c.GetColor());
 			persistOut.Write(TYPE_5250,c.isType5250());
-            return ;
 		}
 
 		public virtual Object PersistIn(IPersistIn persistIn, IAuxiliaryDataManager arg1)
